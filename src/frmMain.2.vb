@@ -265,7 +265,7 @@ Public Class AppSettings
     End Class
 #Region "Toolbar"
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1.Click
         Dim result As DialogResult
         ' Any runtime error in this handler jumps to the end label and returns without a message.
         On Error GoTo noproject
@@ -342,21 +342,21 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 noproject:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton5.Click
         ' The Calculate button and the menu item share the btn1_Click handler, so calculation
         ' behaves the same from both.
         Me.btn1_Click(sender, Me.AcceptButton)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub CalculationToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CalculationToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CalculationToolStripMenuItem.Click
         Me.btn1_Click(sender, Me.AcceptButton)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ContactUsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ContactUsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ContactUsToolStripMenuItem.Click
         My.Forms.contact.ShowDialog()
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ToolStripButton4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripButton4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton4.Click
         On Error GoTo noPrint
         ' The print form is shown and then its Button2_Click handler is called directly. Any error
         ' in either step ends this handler silently.
@@ -365,11 +365,11 @@ noproject:
 noPrint:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintToolStripMenuItem.Click
         Me.ToolStripButton4_Click(sender, Me.AcceptButton)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3.Click
         Dim saveFile As New SaveFileDialog()
         ' Errors while writing end the handler silently, so the title is not updated and the user
         ' is not told.
@@ -419,7 +419,7 @@ noPrint:
 noproject:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton2.Click
         Dim result As DialogResult
         On Error GoTo noproject
         ' This uses the same save-or-confirm logic as New before the current values are replaced
@@ -510,7 +510,7 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 noproject:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitToolStripMenuItem.Click
         Dim result As DialogResult
         On Error GoTo exitProject
         result = MessageBox.Show("Are you sure you want to exit?", "Escalator Calculator", MessageBoxButtons.YesNo, _
@@ -523,23 +523,23 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 exitProject:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripMenuItem.Click
         Me.ToolStripButton3_Click(sender, Me.AcceptButton)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub OpenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenToolStripMenuItem.Click
         Me.ToolStripButton2_Click(sender, Me.AcceptButton)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
         My.Forms.About.ShowDialog()
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NewToolStripMenuItem.Click
         Me.ToolStripButton1_Click(sender, Me.AcceptButton)
     End Sub
 
-    Private Sub SaveToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripMenuItem1.Click
         Dim saveFile As New SaveFileDialog()
         On Error GoTo noproject
         saveFile.Filter = "ECF Files (*.ecf)|*.ecf|All Files (*.*)|*.*"
@@ -580,30 +580,30 @@ exitProject:
 noproject:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton6.Click
         My.Forms.contact.ShowDialog()
     End Sub
     '-----------------------------------------------------------------------------------------------------------
 #End Region
 #Region "StatusBar"
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub StatusBarToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub StatusBarToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StatusBarToolStripMenuItem.Click
         If Me.StatusStrip1.Visible = False Then
             Me.StatusStrip1.Visible = True
-            Me.StatusBarToolStripMenuItem.Checked = StatusBarToolStripMenuItem.Checked
+            Me.StatusBarToolStripMenuItem.Checked = Not StatusBarToolStripMenuItem.Checked
         Else
             Me.StatusStrip1.Visible = False
             Me.StatusBarToolStripMenuItem.Checked = Not StatusBarToolStripMenuItem.Checked
         End If
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ToolStripStatusLabel1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripStatusLabel1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripStatusLabel1.Click
         ' Process.Start with a web address opens it in the system's default browser.
         Dim webURI As String = "http://www.vendor-portal.example"
         System.Diagnostics.Process.Start(webURI)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub ToolStripStatusLabel4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToolStripStatusLabel4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripStatusLabel4.Click
         Dim webURI As String = "http://www.developer-site.example"
         System.Diagnostics.Process.Start(webURI)
     End Sub
@@ -659,7 +659,7 @@ noproject:
 #End Region
 #Region "Info"
     '-----------------------------------------------------------------------------------------------------------
-    Private Sub TextBox37_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox37_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox37.Click
         Dim webURI As String = "http://www.vendor-portal.example"
         System.Diagnostics.Process.Start(webURI)
     End Sub

@@ -31,7 +31,7 @@ Partial Public Class frmMain
     ''' Timer1 is started in Load, and on each tick it puts the current time of day in the status
     ''' bar.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ToolStripStatusLabel5.Text = TimeOfDay
     End Sub
 #End Region
@@ -43,7 +43,7 @@ Partial Public Class frmMain
     ''' the close continues. Any error jumps to die without setting Cancel, so the form still
     ''' closes.
     ''' </summary>
-    Private Sub frmMain_close(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_close(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         On Error GoTo die
 
@@ -68,7 +68,7 @@ die:
     ''' The result boxes are read-only so that only the calculation writes them. Save, print and all
     ''' result panels stay off until the first successful calculation.
     ''' </summary>
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         TextBox1.ReadOnly = True
         TextBox2.ReadOnly = True
