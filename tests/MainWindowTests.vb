@@ -40,10 +40,10 @@ Public Class MainWindowTests
                    main.ToolStripButton5.PerformClick()
                    Values._Depth = 0
                    Dim shown As String = Nothing
-                   WhenDialog(Sub(box)
-                                  shown = box.Text
-                                  Click(box, "OK")
-                              End Sub)
+                   Answer(Sub(box)
+                              shown = box.Text
+                              Press("OK")(box)
+                          End Sub)
                    main.CalculationToolStripMenuItem.PerformClick()
                    Assert.Equal("Escalator Calculator", shown)
                    Assert.False(main.GroupBox1.Visible OrElse main.PictureBox1.Visible)

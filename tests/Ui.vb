@@ -28,8 +28,9 @@ Friend Module Ui
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(60000) Then Throw New TimeoutException("The steps did not end within a minute.")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -43,24 +44,34 @@ Friend Module Ui
         Return condition()
     End Function
 
-    ''' <summary>Answers the next modal dialog that shows, from a timer in the dialog's own message loop.</summary>
-    Sub WhenDialog(ByVal answer As Action(Of Form))
+    ''' <summary>Answers the modal dialogs that show next, one answer each, from a timer in their own message loop.</summary>
+    Sub Answer(ByVal ParamArray answers() As Action(Of Form))
+        Dim pending As New Queue(Of Action(Of Form))(answers)
+        Dim answered As Form = Nothing
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                                   If dialog IsNot Nothing Then
-                                       timer.Dispose()
-                                       answer(dialog)
-                                   End If
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f IsNot answered)
+                                   If dialog Is Nothing Then Return
+                                   answered = dialog
+                                   If pending.Count = 1 Then timer.Dispose()
+                                   pending.Dequeue()(dialog)
                                End Sub
         timer.Start()
     End Sub
 
     ''' <summary>Clicks the dialog's button that bears the text.</summary>
-    Sub Click(ByVal dialog As Control, ByVal text As String)
-        Dim button As Button = Controls(dialog).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = text)
-        button.PerformClick()
-    End Sub
+    Function Press(ByVal text As String) As Action(Of Form)
+        Return Sub(dialog) Controls(dialog).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+    End Function
+
+    ''' <summary>Types the path into a file dialog's file name box and clicks its Save or Open button.</summary>
+    Function ChooseFile(ByVal path As String) As Action(Of Form)
+        Return Sub(dialog)
+                   Dim label As Label = Controls(dialog).OfType(Of Label).First(Function(l) l.Text = "File name:")
+                   Controls(dialog).OfType(Of ComboBox).First(Function(c) Math.Abs(c.Top - label.Top) < 10).Text = path
+                   Controls(dialog).OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+               End Sub
+    End Function
 
     Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Controls(c)))
