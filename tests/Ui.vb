@@ -8,6 +8,8 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
 
+    Private ReadOnly answering As New List(Of System.Windows.Forms.Timer)
+
     Friend ReadOnly Property Forms As Escalator_Calculator.My.MyProject.MyForms
         Get
             Return Escalator_Calculator.My.MyProject.Forms
@@ -22,6 +24,8 @@ Friend Module Ui
                                      Catch ex As Exception
                                          failure = ex
                                      Finally
+                                         answering.ForEach(Sub(timer) timer.Dispose())
+                                         answering.Clear()
                                          For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                              f.Dispose()
                                          Next
@@ -49,6 +53,7 @@ Friend Module Ui
         Dim pending As New Queue(Of Action(Of Form))(answers)
         Dim answered As Form = Nothing
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+        answering.Add(timer)
         AddHandler timer.Tick, Sub()
                                    Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f IsNot answered)
                                    If dialog Is Nothing Then Return
