@@ -17,6 +17,13 @@ Public Class MainWindowTests
         Values._ground = 9.81
     End Sub
 
+    Friend Shared Function CalculatedMain() As frmMain
+        Dim main As frmMain = ShowMain()
+        EnterGoodValues()
+        main.ToolStripButton5.PerformClick()
+        Return main
+    End Function
+
     <Fact>
     Public Sub CalculateFillsTheResultsAndEnablesSaveAndPrint()
         Ui.Run(Sub()
@@ -35,9 +42,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AValueAtZeroIsRefusedAndHidesEarlierResults()
         Ui.Run(Sub()
-                   Dim main As frmMain = ShowMain()
-                   EnterGoodValues()
-                   main.ToolStripButton5.PerformClick()
+                   Dim main As frmMain = CalculatedMain()
                    Values._Depth = 0
                    Dim shown As String = Nothing
                    Answer(Sub(box)

@@ -6,17 +6,10 @@ Public Class ProjectFileTests
 
     Private ReadOnly path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ecf")
 
-    Private Shared Function CalculatedMain() As frmMain
-        Dim main As frmMain = MainWindowTests.ShowMain()
-        MainWindowTests.EnterGoodValues()
-        main.ToolStripButton5.PerformClick()
-        Return main
-    End Function
-
     <Fact>
     Public Sub SaveAsWritesTheProjectAndNamesTheWindowAfterIt()
         Ui.Run(Sub()
-                   Dim main As frmMain = CalculatedMain()
+                   Dim main As frmMain = MainWindowTests.CalculatedMain()
                    Answer(ChooseFile(path))
                    main.SaveToolStripMenuItem1.PerformClick()
                    Dim lines() As String = File.ReadAllLines(path)
@@ -31,7 +24,7 @@ Public Class ProjectFileTests
     <Fact>
     Public Sub SaveAsksForAPathOnceThenWritesTheSameFile()
         Ui.Run(Sub()
-                   Dim main As frmMain = CalculatedMain()
+                   Dim main As frmMain = MainWindowTests.CalculatedMain()
                    Answer(ChooseFile(path))
                    main.ToolStripButton3.PerformClick()
                    Assert.Equal("0.5", File.ReadLines(path).First())
@@ -45,7 +38,7 @@ Public Class ProjectFileTests
     Public Sub OpenReadsTheFileAfterTheSaveQuestion()
         File.WriteAllLines(path, {"0.6", "3", "0.5", "7200", "5", "35", "200", "1.2", "6", "40", "15", "25", "2500", "80", "85", "95", "9.8"})
         Ui.Run(Sub()
-                   Dim main As frmMain = CalculatedMain()
+                   Dim main As frmMain = MainWindowTests.CalculatedMain()
                    Answer(Press("No"), ChooseFile(path))
                    main.ToolStripButton2.PerformClick()
                    Assert.Equal({0.6, 3, 0.5, 7200, 85, 95, 9.8}, {Values._speed, Values._zaribT, Values._Depth, Values._timeValue, Values._stepProcess, Values._gearProcess, Values._ground})
@@ -68,7 +61,7 @@ Public Class ProjectFileTests
     <Fact>
     Public Sub NewSavesOnYesThenResetsTheValuesAndCancelStops()
         Ui.Run(Sub()
-                   Dim main As frmMain = CalculatedMain()
+                   Dim main As frmMain = MainWindowTests.CalculatedMain()
                    Answer(Press("Cancel"))
                    main.ToolStripButton1.PerformClick()
                    Assert.True(Values._speed = 0.5 AndAlso main.GroupBox1.Visible)
