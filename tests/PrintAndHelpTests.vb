@@ -10,6 +10,7 @@ Public Class PrintAndHelpTests
     <Fact>
     Public Sub PrintPreviewsTheResultsAndPrintsThemOnOK()
         Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim pdf As String = Nothing
         Dim before As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf").Length, 0)
         Ui.Run(Sub()
                    Dim main As frmMain = MainWindowTests.CalculatedMain()
@@ -19,8 +20,9 @@ Public Class PrintAndHelpTests
                    Answer(Press("OK"))
                    main.PrintToolStripMenuItem.PerformClick()
                    Assert.True(WaitFor(Function() Directory.Exists(folder) AndAlso Directory.GetFiles(folder, "*.pdf").Length > before, 30))
+                   pdf = Directory.GetFiles(folder, "*.pdf").OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
+                   Assert.True(WaitFor(Function() File.ReadAllText(pdf).TrimEnd().EndsWith("%%EOF"), 30))
                End Sub)
-        Dim pdf As String = Directory.GetFiles(folder, "*.pdf").OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
         Dim pdftotext As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim text As String = pdftotext.StandardOutput.ReadToEnd()
         Assert.Contains("Capacity", text)
