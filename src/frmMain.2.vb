@@ -287,13 +287,18 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If result = Windows.Forms.DialogResult.No Then
             ElseIf result = Windows.Forms.DialogResult.Yes Then
                 Me.ToolStripButton3_Click(sender, Me.AcceptButton)
+                ' A cancelled Save As leaves the project without a path, and nothing is reset.
+                If Me.RichTextBox1.Text = "" Then Exit Sub
             Else
                 Exit Sub
             End If
         End If
 
-        ' PictureBox8 is shown first and Timer4 begins the picture rotation from that image.
+        ' PictureBox8 is shown first and Timer4 begins the picture rotation from that image, once
+        ' the running rotation is stopped.
         Me.PictureBox8.Visible = True
+        Me.Timer2.Stop()
+        Me.Timer3.Stop()
         Me.Timer4.Start()
         Me.ToolStripButton4.Enabled = False
         Me.ToolStripButton3.Enabled = False
@@ -315,6 +320,8 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         Me.PictureBox3.Visible = False
         Me.PictureBox4.Visible = False
         Me.RectangleShape1.Visible = False
+        ' The new project has no file yet, so the next Save asks for one.
+        Me.RichTextBox1.Text = ""
         ' These reset values repeat the field initializers above (0.4, 3600, 5, 3000, 75, 9.81,
         ' the rest 0). Changing a default in one place without the other makes New differ from a
         ' fresh start.
@@ -371,8 +378,8 @@ noPrint:
     '-----------------------------------------------------------------------------------------------------------
     Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3.Click
         Dim saveFile As New SaveFileDialog()
-        ' Errors while writing end the handler silently, so the title is not updated and the user
-        ' is not told.
+        Dim Writer As StreamWriter = Nothing
+        ' An error while writing closes the file and is shown to the user.
         On Error GoTo noproject
         saveFile.Filter = "ECF Files (*.ecf)|*.ecf|All Files (*.*)|*.*"
         saveFile.FilterIndex = 1
@@ -389,7 +396,7 @@ noPrint:
             saveFile.FileName = Me.RichTextBox1.Text
             ' False opens the file for overwrite, not append, so the file holds only the seventeen
             ' lines written here.
-            Dim Writer As StreamWriter = New StreamWriter(Me.RichTextBox1.Text, False)
+            Writer = New StreamWriter(Me.RichTextBox1.Text, False)
             ' The file format is these seventeen lines, one number per line, in exactly this
             ' order. The reader in ToolStripButton2_Click and the writer in
             ' SaveToolStripMenuItem1_Click use the same order, so adding, removing or reordering a
@@ -417,6 +424,8 @@ noPrint:
         End If
         Exit Sub
 noproject:
+        If Writer IsNot Nothing Then Writer.Dispose()
+        MessageBox.Show(Err.Description, "Escalator Calculator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton2.Click
@@ -438,6 +447,7 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If result = System.Windows.Forms.DialogResult.No Then
             ElseIf result = System.Windows.Forms.DialogResult.Yes Then
                 Me.ToolStripButton3_Click(sender, Me.AcceptButton)
+                If Me.RichTextBox1.Text = "" Then Exit Sub
             Else
                 Exit Sub
             End If
@@ -465,6 +475,8 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         Me.PictureBox4.Visible = False
         Me.RectangleShape1.Visible = False
         Me.PictureBox8.Visible = True
+        Me.Timer2.Stop()
+        Me.Timer3.Stop()
         Me.Timer4.Start()
         Dim openFile As New OpenFileDialog()
 
@@ -505,9 +517,12 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 Me.PropertyGrid1.Refresh()
             End Using
             myStream.Close()
+            ' Save writes to the opened file from now on.
+            Me.RichTextBox1.Text = openFile.FileName
         End If
         Exit Sub
 noproject:
+        MessageBox.Show(Err.Description, "Escalator Calculator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitToolStripMenuItem.Click
@@ -541,6 +556,7 @@ exitProject:
 
     Private Sub SaveToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripMenuItem1.Click
         Dim saveFile As New SaveFileDialog()
+        Dim Writer As StreamWriter = Nothing
         On Error GoTo noproject
         saveFile.Filter = "ECF Files (*.ecf)|*.ecf|All Files (*.*)|*.*"
         saveFile.FilterIndex = 1
@@ -552,7 +568,7 @@ exitProject:
 
             Dim myStream As String
             myStream = saveFile.FileName
-            Dim Writer As StreamWriter = New StreamWriter(myStream, False)
+            Writer = New StreamWriter(myStream, False)
             Writer.WriteLine(AppSettings._speed)
             Writer.WriteLine(AppSettings._zaribT)
             Writer.WriteLine(AppSettings._Depth)
@@ -578,6 +594,8 @@ exitProject:
         End If
         Exit Sub
 noproject:
+        If Writer IsNot Nothing Then Writer.Dispose()
+        MessageBox.Show(Err.Description, "Escalator Calculator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton6.Click

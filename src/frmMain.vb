@@ -161,7 +161,7 @@ die:
 
 #Region "Calculate"
 
-    Public Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Public Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' All animation timers stop once results are shown. PictureBox8, which Load made visible
         ' while Timer4 runs, is hidden here.
         Timer2.Stop()
@@ -236,8 +236,8 @@ die:
 
         ' The step angle is converted from degrees to radians before Sin and Cos. Its sine is
         ' reused below for several other results.
-        sinus = Math.Sin(((AppSettings._stepDegree * 3.141592625) / 180))
-        zaviye = Math.Cos(((AppSettings._stepDegree * 3.141592625) / 180))
+        sinus = Math.Sin(((AppSettings._stepDegree * Math.PI) / 180))
+        zaviye = Math.Cos(((AppSettings._stepDegree * Math.PI) / 180))
         ' Height times cos/sin is height divided by the tangent of the step angle. For example, 30
         ' degrees and height 6 give 6 * 0.866 / 0.5 ≈ 10.392.
         d = AppSettings._height * (zaviye / sinus)
@@ -330,7 +330,7 @@ die:
 
 #End Region
 
-    Public Sub btn1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub btn1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Every input must be above zero before the calculation runs, because Depth, the step
         ' spacing and the efficiency percentages end up as divisors. VB's Or evaluates every
         ' comparison, so a single non-positive value is enough to block the calculation.

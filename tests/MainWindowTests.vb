@@ -29,7 +29,7 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Dim main As frmMain = ShowMain()
                    EnterGoodValues()
-                   main.ToolStripButton5.PerformClick()
+                   main.CalculationToolStripMenuItem.PerformClick()
                    Assert.Equal("9,000.000" & vbCrLf, main.TextBox4.Text)
                    Assert.Equal("10.392" & vbCrLf, main.TextBox5.Text)
                    Assert.Equal("30.000" & vbCrLf, main.TextBox15.Text)
@@ -44,13 +44,10 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Dim main As frmMain = CalculatedMain()
                    Values._Depth = 0
-                   Dim shown As String = Nothing
-                   Answer(Sub(box)
-                              shown = box.Text
-                              Press("OK")(box)
-                          End Sub)
-                   main.CalculationToolStripMenuItem.PerformClick()
-                   Assert.Equal("Escalator Calculator", shown)
+                   Dim shown As New List(Of String)
+                   Answer(NoteAndPressOK(shown))
+                   main.Button1.PerformClick()
+                   Assert.Equal({"Escalator Calculator"}, shown)
                    Assert.False(main.GroupBox1.Visible OrElse main.PictureBox1.Visible)
                    Assert.False(main.ToolStripButton3.Enabled OrElse main.SaveToolStripMenuItem1.Enabled OrElse main.PrintToolStripMenuItem.Enabled)
                End Sub)

@@ -31,6 +31,13 @@ Public Class ProjectFileTests
                    Values._speed = 0.7
                    main.SaveToolStripMenuItem.PerformClick()
                    Assert.Equal("0.7", File.ReadLines(path).First())
+                   File.Delete(path)
+                   Directory.CreateDirectory(path)
+                   Dim shown As New List(Of String)
+                   Answer(NoteAndPressOK(shown))
+                   main.SaveToolStripMenuItem.PerformClick()
+                   Directory.Delete(path)
+                   Assert.Equal({"Escalator Calculator"}, shown)
                End Sub)
     End Sub
 
@@ -43,6 +50,10 @@ Public Class ProjectFileTests
                    main.ToolStripButton2.PerformClick()
                    Assert.Equal({0.6, 3, 0.5, 7200, 85, 95, 9.8}, {Values._speed, Values._zaribT, Values._Depth, Values._timeValue, Values._stepProcess, Values._gearProcess, Values._ground})
                    Assert.False(main.GroupBox1.Visible OrElse main.ToolStripButton3.Enabled)
+                   Values._speed = 0.9
+                   main.ToolStripButton5.PerformClick()
+                   main.ToolStripButton3.PerformClick()
+                   Assert.Equal("0.9", File.ReadLines(path).First())
                End Sub)
     End Sub
 
@@ -52,7 +63,7 @@ Public Class ProjectFileTests
         Ui.Run(Sub()
                    Dim main As frmMain = MainWindowTests.ShowMain()
                    MainWindowTests.EnterGoodValues()
-                   Answer(Press("Yes"), ChooseFile(path))
+                   Answer(Press("Yes"), ChooseFile(path), Press("OK"))
                    main.OpenToolStripMenuItem.PerformClick()
                    Assert.Equal({0.6, 3, 0.4, 3600}, {Values._speed, Values._zaribT, Values._Depth, Values._timeValue})
                End Sub)
@@ -65,12 +76,21 @@ Public Class ProjectFileTests
                    Answer(Press("Cancel"))
                    main.ToolStripButton1.PerformClick()
                    Assert.True(Values._speed = 0.5 AndAlso main.GroupBox1.Visible)
+                   Answer(Press("Yes"), Press("Cancel"))
+                   main.ToolStripButton1.PerformClick()
+                   Assert.True(Values._speed = 0.5 AndAlso main.GroupBox1.Visible)
                    Answer(Press("Yes"), ChooseFile(path))
                    main.NewToolStripMenuItem.PerformClick()
                    Assert.Equal("0.5", File.ReadLines(path).First())
                    Assert.Equal({0, 0, 0.4, 3600, 5, 3000, 75, 0, 9.81}, {Values._speed, Values._zaribT, Values._Depth, Values._timeValue, Values._piecePower, Values._knobPower, Values._personWeight, Values._gearProcess, Values._ground})
                    Assert.False(main.GroupBox1.Visible OrElse main.ToolStripButton3.Enabled OrElse main.PrintToolStripMenuItem.Enabled)
                    Assert.True(main.Timer4.Enabled)
+                   Dim other As String = path & ".ecf"
+                   MainWindowTests.EnterGoodValues()
+                   main.ToolStripButton5.PerformClick()
+                   Answer(ChooseFile(other))
+                   main.ToolStripButton3.PerformClick()
+                   Assert.True(File.Exists(other))
                End Sub)
     End Sub
 

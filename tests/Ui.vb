@@ -69,6 +69,14 @@ Friend Module Ui
         Return Sub(dialog) Controls(dialog).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
     End Function
 
+    ''' <summary>Notes the dialog's title, then clicks its OK button.</summary>
+    Function NoteAndPressOK(ByVal titles As List(Of String)) As Action(Of Form)
+        Return Sub(dialog)
+                   titles.Add(dialog.Text)
+                   Press("OK")(dialog)
+               End Sub
+    End Function
+
     ''' <summary>Types the path into a file dialog's file name box and clicks its Save or Open button.</summary>
     Function ChooseFile(ByVal path As String) As Action(Of Form)
         Return Sub(dialog)
