@@ -391,8 +391,6 @@ noPrint:
             Me.SaveToolStripMenuItem1_Click(sender, Me.AcceptButton)
         End If
         If Me.RichTextBox1.Text <> "" Then
-            Dim myStream As String
-            myStream = saveFile.FileName
             saveFile.FileName = Me.RichTextBox1.Text
             ' False opens the file for overwrite, not append, so the file holds only the seventeen
             ' lines written here.
@@ -566,9 +564,7 @@ exitProject:
         ' the caller in ToolStripButton3_Click checks.
         If saveFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-            Dim myStream As String
-            myStream = saveFile.FileName
-            Writer = New StreamWriter(myStream, False)
+            Writer = New StreamWriter(saveFile.FileName, False)
             Writer.WriteLine(AppSettings._speed)
             Writer.WriteLine(AppSettings._zaribT)
             Writer.WriteLine(AppSettings._Depth)
