@@ -286,7 +286,7 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
             If result = Windows.Forms.DialogResult.No Then
             ElseIf result = Windows.Forms.DialogResult.Yes Then
-                Me.ToolStripButton3_Click(sender, Me.AcceptButton)
+                Me.ToolStripButton3_Click(sender, e)
                 ' A cancelled Save As leaves the project without a path, and nothing is reset.
                 If Me.RichTextBox1.Text = "" Then Exit Sub
             Else
@@ -352,11 +352,11 @@ noproject:
     Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton5.Click
         ' The Calculate button and the menu item share the btn1_Click handler, so calculation
         ' behaves the same from both.
-        Me.btn1_Click(sender, Me.AcceptButton)
+        Me.btn1_Click(sender, e)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub CalculationToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CalculationToolStripMenuItem.Click
-        Me.btn1_Click(sender, Me.AcceptButton)
+        Me.btn1_Click(sender, e)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub ContactUsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ContactUsToolStripMenuItem.Click
@@ -368,12 +368,12 @@ noproject:
         ' The print form is shown and then its Button2_Click handler is called directly. Any error
         ' in either step ends this handler silently.
         My.Forms.frmPrint.Show()
-        My.Forms.frmPrint.Button2_Click(sender, Me.AcceptButton)
+        My.Forms.frmPrint.Button2_Click(sender, e)
 noPrint:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintToolStripMenuItem.Click
-        Me.ToolStripButton4_Click(sender, Me.AcceptButton)
+        Me.ToolStripButton4_Click(sender, e)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3.Click
@@ -388,7 +388,7 @@ noPrint:
         ' never been saved, so this falls through to Save As. A successful Save As fills the box,
         ' so the block below then writes the same file again with the same values.
         If Me.RichTextBox1.Text = "" Then
-            Me.SaveToolStripMenuItem1_Click(sender, Me.AcceptButton)
+            Me.SaveToolStripMenuItem1_Click(sender, e)
         End If
         If Me.RichTextBox1.Text <> "" Then
             saveFile.FileName = Me.RichTextBox1.Text
@@ -444,7 +444,7 @@ MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
             If result = System.Windows.Forms.DialogResult.No Then
             ElseIf result = System.Windows.Forms.DialogResult.Yes Then
-                Me.ToolStripButton3_Click(sender, Me.AcceptButton)
+                Me.ToolStripButton3_Click(sender, e)
                 If Me.RichTextBox1.Text = "" Then Exit Sub
             Else
                 Exit Sub
@@ -537,11 +537,11 @@ exitProject:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripMenuItem.Click
-        Me.ToolStripButton3_Click(sender, Me.AcceptButton)
+        Me.ToolStripButton3_Click(sender, e)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenToolStripMenuItem.Click
-        Me.ToolStripButton2_Click(sender, Me.AcceptButton)
+        Me.ToolStripButton2_Click(sender, e)
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
@@ -549,7 +549,7 @@ exitProject:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NewToolStripMenuItem.Click
-        Me.ToolStripButton1_Click(sender, Me.AcceptButton)
+        Me.ToolStripButton1_Click(sender, e)
     End Sub
 
     Private Sub SaveToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripMenuItem1.Click

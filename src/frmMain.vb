@@ -361,7 +361,7 @@ die:
 
         Else
             ' The calculation runs from here only after every value has passed the check above.
-            Button1_Click(sender, AcceptButton)
+            Button1_Click(sender, e)
         End If
 
     End Sub
