@@ -221,10 +221,10 @@ die:
         Dim massa As Double
         Dim zaviye As Double, sinus As Double
         Dim d As Double
-        Dim j As Double, meirjtak As Double, ch As Double, stepk As Double
-        Dim farstep As Double, wstep As Double, bx1 As Double
+        Dim ch As Double
+        Dim farstep As Double, wstep As Double
 
-        Dim ap2 As Double, power As Double, dast As Double
+        Dim power As Double
 
         ' This is speed times timeValue times zaribT, divided by Depth. For example, 0.5, 3600, 2
         ' and 0.4 give 0.5 * 3600 * 2 / 0.4 = 9000.
@@ -248,9 +248,8 @@ die:
         TextBox8.Text = wstep
         TextBox8.Text = FormatNumber(wstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        stepk = d
-        TextBox9.Text = stepk
-        TextBox9.Text = FormatNumber(stepk, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox9.Text = d
+        TextBox9.Text = FormatNumber(d, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         ' The step value is scaled by the sine and divided by 1000. For example, 400 at 30 degrees
         ' gives 400 * 0.5 / 1000 = 0.2.
@@ -258,37 +257,28 @@ die:
         TextBox12.Text = farstep
         TextBox12.Text = FormatNumber(farstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        bx1 = sinus
-        TextBox13.Text = bx1
-        TextBox13.Text = FormatNumber(bx1, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox13.Text = sinus
+        TextBox13.Text = FormatNumber(sinus, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        dast = sinus
-        TextBox28.Text = dast
-        TextBox28.Text = FormatNumber(dast, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox28.Text = sinus
+        TextBox28.Text = FormatNumber(sinus, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        ap2 = sinus
-        TextBox21.Text = ap2
-        TextBox21.Text = FormatNumber(ap2, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox21.Text = sinus
+        TextBox21.Text = FormatNumber(sinus, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         ' Height is divided by the scaled step value. With height 6 and farstep 0.2 this gives 30.
-        ' The variable s below repeats this same quotient.
         ch = AppSettings._height / farstep
         TextBox15.Text = ch
         TextBox15.Text = FormatNumber(ch, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        meirjtak = farstep
-        TextBox17.Text = meirjtak
-        TextBox17.Text = FormatNumber(meirjtak, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox17.Text = farstep
+        TextBox17.Text = FormatNumber(farstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        j = wstep
-        TextBox18.Text = j
-        TextBox18.Text = FormatNumber(j, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox18.Text = wstep
+        TextBox18.Text = FormatNumber(wstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        Dim kabel As Double
-
-        kabel = ch
-        TextBox23.Text = kabel
-        TextBox23.Text = FormatNumber(kabel, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox23.Text = ch
+        TextBox23.Text = FormatNumber(ch, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         ' The chain and step weight load along the incline, the step load and the spring value are
         ' summed and then halved. For example, with ch 30, weights 10 and 20, sin 0.5, wstep 100
@@ -297,26 +287,19 @@ die:
         TextBox22.Text = power
         TextBox22.Text = FormatNumber(power, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        Dim bx6 As Double, bx7 As Double, bx8 As Double, bx9 As Double
+        TextBox29.Text = AppSettings._zaribT
+        TextBox29.Text = FormatNumber(AppSettings._zaribT, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        bx9 = AppSettings._zaribT
-        TextBox29.Text = bx9
-        TextBox29.Text = FormatNumber(bx9, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox27.Text = AppSettings._height
+        TextBox27.Text = FormatNumber(AppSettings._height, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        bx8 = AppSettings._height
-        TextBox27.Text = bx8
-        TextBox27.Text = FormatNumber(bx8, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox26.Text = farstep
+        TextBox26.Text = FormatNumber(farstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        bx7 = farstep
-        TextBox26.Text = bx7
-        TextBox26.Text = FormatNumber(bx7, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox25.Text = AppSettings._speed
+        TextBox25.Text = FormatNumber(AppSettings._speed, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        bx6 = AppSettings._speed
-        TextBox25.Text = bx6
-        TextBox25.Text = FormatNumber(bx6, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
-
-        Dim s As Double = AppSettings._height / farstep
-        Dim s2 As Double = (((AppSettings._personWeight * AppSettings._ground * (AppSettings._zaribT * sinus * s * AppSettings._speed))) + AppSettings._knobPower)
+        Dim s2 As Double = (((AppSettings._personWeight * AppSettings._ground * (AppSettings._zaribT * sinus * ch * AppSettings._speed))) + AppSettings._knobPower)
         ' Both efficiencies are entered as percentages and turned into fractions here, then scaled
         ' by 1000. For example, 90 and 80 give 0.9 * 0.8 * 1000 = 720.
         Dim s3 As Double = ((AppSettings._stepProcess / 100) * (AppSettings._gearProcess / 100)) * 1000
