@@ -218,44 +218,44 @@ die:
         TextBox34.Text = AppSettings._stepProcess
         TextBox33.Text = AppSettings._gearProcess
 
-        Dim massa As Double
-        Dim zaviye As Double, sinus As Double
-        Dim d As Double
-        Dim ch As Double
-        Dim farstep As Double, wstep As Double
+        Dim capacity As Double
+        Dim cosinus As Double, sinus As Double
+        Dim length As Double
+        Dim stepCount As Double
+        Dim stepHeight As Double, passengersLoad As Double
 
-        Dim power As Double
+        Dim chainForce As Double
 
         ' This is speed times timeValue times zaribT, divided by Depth. For example, 0.5, 3600, 2
         ' and 0.4 give 0.5 * 3600 * 2 / 0.4 = 9000.
-        massa = (AppSettings._speed * AppSettings._timeValue * AppSettings._zaribT) / AppSettings._Depth
-        TextBox4.Text = massa
+        capacity = (AppSettings._speed * AppSettings._timeValue * AppSettings._zaribT) / AppSettings._Depth
+        TextBox4.Text = capacity
         ' The raw number written just above is replaced at once. Only the text rounded to three
         ' decimals, with a leading zero and a line break, stays in the box.
-        TextBox4.Text = FormatNumber(massa, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox4.Text = FormatNumber(capacity, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         ' The step angle is converted from degrees to radians before Sin and Cos. Its sine is
         ' reused below for several other results.
         sinus = Math.Sin(((AppSettings._stepDegree * Math.PI) / 180))
-        zaviye = Math.Cos(((AppSettings._stepDegree * Math.PI) / 180))
+        cosinus = Math.Cos(((AppSettings._stepDegree * Math.PI) / 180))
         ' Height times cos/sin is height divided by the tangent of the step angle. For example, 30
         ' degrees and height 6 give 6 * 0.866 / 0.5 ≈ 10.392.
-        d = AppSettings._height * (zaviye / sinus)
-        TextBox5.Text = d
-        TextBox5.Text = FormatNumber(d, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        length = AppSettings._height * (cosinus / sinus)
+        TextBox5.Text = length
+        TextBox5.Text = FormatNumber(length, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        wstep = AppSettings._widthStep * AppSettings._piecePower * d
-        TextBox8.Text = wstep
-        TextBox8.Text = FormatNumber(wstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        passengersLoad = AppSettings._widthStep * AppSettings._piecePower * length
+        TextBox8.Text = passengersLoad
+        TextBox8.Text = FormatNumber(passengersLoad, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        TextBox9.Text = d
-        TextBox9.Text = FormatNumber(d, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox9.Text = length
+        TextBox9.Text = FormatNumber(length, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         ' The step value is scaled by the sine and divided by 1000. For example, 400 at 30 degrees
         ' gives 400 * 0.5 / 1000 = 0.2.
-        farstep = (AppSettings._farStep * sinus) / 1000
-        TextBox12.Text = farstep
-        TextBox12.Text = FormatNumber(farstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        stepHeight = (AppSettings._farStep * sinus) / 1000
+        TextBox12.Text = stepHeight
+        TextBox12.Text = FormatNumber(stepHeight, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         TextBox13.Text = sinus
         TextBox13.Text = FormatNumber(sinus, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
@@ -266,26 +266,26 @@ die:
         TextBox21.Text = sinus
         TextBox21.Text = FormatNumber(sinus, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        ' Height is divided by the scaled step value. With height 6 and farstep 0.2 this gives 30.
-        ch = AppSettings._height / farstep
-        TextBox15.Text = ch
-        TextBox15.Text = FormatNumber(ch, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        ' Height is divided by the scaled step value. With height 6 and step height 0.2 this gives 30.
+        stepCount = AppSettings._height / stepHeight
+        TextBox15.Text = stepCount
+        TextBox15.Text = FormatNumber(stepCount, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        TextBox17.Text = farstep
-        TextBox17.Text = FormatNumber(farstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox17.Text = stepHeight
+        TextBox17.Text = FormatNumber(stepHeight, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        TextBox18.Text = wstep
-        TextBox18.Text = FormatNumber(wstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox18.Text = passengersLoad
+        TextBox18.Text = FormatNumber(passengersLoad, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        TextBox23.Text = ch
-        TextBox23.Text = FormatNumber(ch, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox23.Text = stepCount
+        TextBox23.Text = FormatNumber(stepCount, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         ' The chain and step weight load along the incline, the step load and the spring value are
-        ' summed and then halved. For example, with ch 30, weights 10 and 20, sin 0.5, wstep 100
-        ' and spring 50, this gives (450 + 50 + 50) / 2 = 275.
-        power = ((ch * (AppSettings._chainWeight + AppSettings._stepWeight) * sinus) + (wstep * sinus) + AppSettings._springPower) / 2
-        TextBox22.Text = power
-        TextBox22.Text = FormatNumber(power, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        ' summed and then halved. For example, with step count 30, weights 10 and 20, sin 0.5,
+        ' passengers' load 100 and spring 50, this gives (450 + 50 + 50) / 2 = 275.
+        chainForce = ((stepCount * (AppSettings._chainWeight + AppSettings._stepWeight) * sinus) + (passengersLoad * sinus) + AppSettings._springPower) / 2
+        TextBox22.Text = chainForce
+        TextBox22.Text = FormatNumber(chainForce, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         TextBox29.Text = AppSettings._zaribT
         TextBox29.Text = FormatNumber(AppSettings._zaribT, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
@@ -293,20 +293,20 @@ die:
         TextBox27.Text = AppSettings._height
         TextBox27.Text = FormatNumber(AppSettings._height, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        TextBox26.Text = farstep
-        TextBox26.Text = FormatNumber(farstep, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        TextBox26.Text = stepHeight
+        TextBox26.Text = FormatNumber(stepHeight, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
         TextBox25.Text = AppSettings._speed
         TextBox25.Text = FormatNumber(AppSettings._speed, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
-        Dim s2 As Double = (((AppSettings._personWeight * AppSettings._ground * (AppSettings._zaribT * sinus * ch * AppSettings._speed))) + AppSettings._knobPower)
+        Dim loadTerm As Double = (((AppSettings._personWeight * AppSettings._ground * (AppSettings._zaribT * sinus * stepCount * AppSettings._speed))) + AppSettings._knobPower)
         ' Both efficiencies are entered as percentages and turned into fractions here, then scaled
         ' by 1000. For example, 90 and 80 give 0.9 * 0.8 * 1000 = 720.
-        Dim s3 As Double = ((AppSettings._stepProcess / 100) * (AppSettings._gearProcess / 100)) * 1000
+        Dim efficiencyTerm As Double = ((AppSettings._stepProcess / 100) * (AppSettings._gearProcess / 100)) * 1000
         ' The required power is the load term divided by the combined efficiency term.
-        Dim quvvat As Double = s2 / s3
-        TextBox32.Text = quvvat
-        TextBox32.Text = FormatNumber(quvvat, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
+        Dim motorPower As Double = loadTerm / efficiencyTerm
+        TextBox32.Text = motorPower
+        TextBox32.Text = FormatNumber(motorPower, 3, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.UseDefault, Microsoft.VisualBasic.TriState.UseDefault) & vbCrLf
 
     End Sub
 
