@@ -161,7 +161,7 @@ die:
 
 #Region "Calculate"
 
-    Public Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub Calculate(ByVal sender As Object, ByVal e As System.EventArgs)
         ' All animation timers stop once results are shown. PictureBox8, which Load made visible
         ' while Timer4 runs, is hidden here.
         Timer2.Stop()
@@ -344,7 +344,7 @@ die:
 
         Else
             ' The calculation runs from here only after every value has passed the check above.
-            Button1_Click(sender, e)
+            Calculate(sender, e)
         End If
 
     End Sub
