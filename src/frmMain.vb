@@ -47,7 +47,7 @@ Partial Public Class frmMain
 
         On Error GoTo die
 
-lb: Dim r As DialogResult
+        Dim r As DialogResult
         r = MessageBox.Show("Are you sure you want to exit?", "Escalator Calculator", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If r = System.Windows.Forms.DialogResult.No Then
             e.Cancel = True
@@ -149,11 +149,9 @@ die:
 
         Me.Text = "Escalator Calculator"
         AutoScroll = True
-        Dim apl As New AppSettings
-
         ' The grid edits a new AppSettings instance, while the calculation reads the AppSettings
         ' members through the type name.
-        Me.PropertyGrid1.SelectedObject = apl
+        Me.PropertyGrid1.SelectedObject = New AppSettings
 
 
     End Sub
@@ -339,8 +337,7 @@ die:
             PictureBox3.Visible = False
             PictureBox4.Visible = False
             RectangleShape1.Visible = False
-            Dim r As DialogResult
-            r = MessageBox.Show("Please correct the value(s).", "Escalator Calculator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show("Please correct the value(s).", "Escalator Calculator", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         Else
             ' The calculation runs from here only after every value has passed the check above.
