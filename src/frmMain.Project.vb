@@ -377,13 +377,9 @@ noPrint:
     End Sub
     '-----------------------------------------------------------------------------------------------------------
     Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3.Click
-        Dim saveFile As New SaveFileDialog()
         Dim Writer As StreamWriter = Nothing
         ' An error while writing closes the file and is shown to the user.
         On Error GoTo noproject
-        saveFile.Filter = "ECF Files (*.ecf)|*.ecf|All Files (*.*)|*.*"
-        saveFile.FilterIndex = 1
-        saveFile.RestoreDirectory = True
         ' RichTextBox1 holds the current project path, and an empty box means the project has
         ' never been saved, so this falls through to Save As. A successful Save As fills the box,
         ' so the block below then writes the same file again with the same values.
@@ -391,7 +387,6 @@ noPrint:
             Me.SaveToolStripMenuItem1_Click(sender, e)
         End If
         If Me.RichTextBox1.Text <> "" Then
-            saveFile.FileName = Me.RichTextBox1.Text
             ' False opens the file for overwrite, not append, so the file holds only the seventeen
             ' lines written here.
             Writer = New StreamWriter(Me.RichTextBox1.Text, False)
